@@ -113,6 +113,10 @@ Public Class Form1
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        System.Diagnostics.Process.Start("http://blog.163.com/cysaren")
+        If Environment.OSVersion.Platform = PlatformID.Unix Then
+            System.Diagnostics.Process.Start("xdg-open", "http://blog.163.com/cysaren")
+        Else
+            System.Diagnostics.Process.Start("http://blog.163.com/cysaren")
+        End If
     End Sub
 End Class
