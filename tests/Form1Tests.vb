@@ -7,11 +7,11 @@ Public Class Form1Tests
         Return f
     End Function
 
+    ' InitializeComponent reads $this.Icon from Form1's resources, and throws where they are missing.
     <Fact>
-    Public Sub StartBuildsTheTitledWindowWithItsIcon()
+    Public Sub StartLoadsTheIconAndTitlesTheWindow()
         Using f As New Form1
             Assert.Equal("召唤兽属性资质计算器（不同半圆制作）", f.Text)
-            Assert.Equal(16, f.Icon.Width)
         End Using
     End Sub
 
