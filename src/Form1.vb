@@ -20,13 +20,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim a, b, c As Double
+        Dim strength, points, aptitude As Double
         ' Text converts to Double implicitly using the current culture; empty or non-numeric input
         ' throws, as in every calculate handler.
-        b = LLDS.Text
-        c = LLZZ.Text
-        a = b * c
-        LL.Text = CStr(a)
+        points = LLDS.Text
+        aptitude = LLZZ.Text
+        strength = points * aptitude
+        LL.Text = CStr(strength)
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
@@ -37,11 +37,11 @@ Public Class Form1
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
-        Dim a, b, c As Double
-        b = NLDS.Text
-        c = NLZZ.Text
-        a = b * c
-        FYL.Text = CStr(a)
+        Dim defence, points, aptitude As Double
+        points = NLDS.Text
+        aptitude = NLZZ.Text
+        defence = points * aptitude
+        FYL.Text = CStr(defence)
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
@@ -51,15 +51,15 @@ Public Class Form1
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
-        Dim a, b, c, d As Double
-        c = MJDS.Text
-        d = MJZZ.Text
-        a = c * d
+        Dim evasion, dexterity, points, aptitude As Double
+        points = MJDS.Text
+        aptitude = MJZZ.Text
+        evasion = points * aptitude
         ' Dexterity is 0.7 of evasion: 100 points at aptitude 1.5 give 150 evasion and 105
         ' dexterity.
-        b = (d * c) * 0.7
-        HB.Text = CStr(a)
-        LQ.Text = CStr(b)
+        dexterity = (aptitude * points) * 0.7
+        HB.Text = CStr(evasion)
+        LQ.Text = CStr(dexterity)
 
     End Sub
 
@@ -73,12 +73,12 @@ Public Class Form1
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
-        Dim a, b, c As Double
-        b = TLDS.Text
-        c = TLZZ.Text
+        Dim hitPoints, points, aptitude As Double
+        points = TLDS.Text
+        aptitude = TLZZ.Text
         ' 50 points at aptitude 1.2 give 360 HP.
-        a = (b * c) * 6
-        HP.Text = CStr(a)
+        hitPoints = (points * aptitude) * 6
+        HP.Text = CStr(hitPoints)
 
     End Sub
 
@@ -90,16 +90,16 @@ Public Class Form1
     End Sub
 
     Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
-        Dim IA, IB, IC, ID, IE As Double
-        IA = LL2.Text
-        ID = TL2.Text
-        IE = NL2.Text
-        IB = JSL2.Text
-        IC = XLZZ.Text
+        Dim strength, points, aptitude, stamina, endurance As Double
+        strength = LL2.Text
+        stamina = TL2.Text
+        endurance = NL2.Text
+        points = JSL2.Text
+        aptitude = XLZZ.Text
         ' Spirit adds a fifth of strength, stamina and endurance (LL2, TL2, NL2) to the 心力 points
         ' in JSL2, then scales by aptitude: (10 + 0.2 × 60) × 1.2 = 26.4.
-        IA = (IB + 0.2 * (IA + IE + ID)) * IC
-        JSL.Text = CStr(IA)
+        strength = (points + 0.2 * (strength + endurance + stamina)) * aptitude
+        JSL.Text = CStr(strength)
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
