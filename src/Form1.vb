@@ -98,8 +98,7 @@ Public Class Form1
         aptitude = XLZZ.Text
         ' Spirit adds a fifth of strength, stamina and endurance (LL2, TL2, NL2) to the 心力 points
         ' in JSL2, then scales by aptitude: (10 + 0.2 × 60) × 1.2 = 26.4.
-        strength = (points + 0.2 * (strength + endurance + stamina)) * aptitude
-        JSL.Text = CStr(strength)
+        JSL.Text = CStr((points + 0.2 * (strength + endurance + stamina)) * aptitude)
     End Sub
 
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
